@@ -17,7 +17,7 @@ Public Class MainWindowTests
     End Function
 
     <Fact>
-    Public Sub ExampleLineFillsTheOverridesAndSends()
+    Public Sub ExampleLineFillsTheOverridesAndSetsShowSetSettings()
         SwithMailv15.My.Settings.ToAddress = ""
         Dim f As SwithMailv15.frmMain = Parse("/silent", "/toaddress:1@mail.com;2@mail.com", "/cc", "cc@mail.com",
                                               "/subject:here ya go", "/body:line 1<br/>line 2", "/html=true")
