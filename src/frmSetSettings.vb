@@ -102,8 +102,8 @@ Public Class frmSetSettings
                 .Subject = strSubject
                 If HTMLEmail Then
                     ' Line breaks typed in the body box would collapse in HTML, so "Hi" & vbCrLf &
-                    ' "Bye" is sent as "Hi<br/>Bye".
-                    .Body = strBody.Replace(vbCrLf, "<br/>")
+                    ' "Bye" (or vbLf alone, as Mono's text box gives it) is sent as "Hi<br/>Bye".
+                    .Body = strBody.Replace(vbCrLf, vbLf).Replace(vbLf, "<br/>")
                 Else : .Body = strBody
                 End If
             End With

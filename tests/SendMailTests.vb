@@ -52,7 +52,7 @@ Public Class SendMailTests
         File.WriteAllText(Attachment, "attached text")
         Forms.frmSetSettings.SendMail("one@example.org; two@example.org,", "cc@example.org", "bcc@example.org", Attachment,
                                       "ann@example.org", "", "Ann Sender", False, "127.0.0.1", Port.ToString,
-                                      "Weekly report", "line 1" & vbCrLf & "line 2", True, False)
+                                      "Weekly report", "line 1" & vbCrLf & "line 2" & vbLf & "line 3", True, False)
         Dim Mail As String = Assert.Single(Delivered())
         Assert.Contains("From: ""Ann Sender"" <ann@example.org>", Mail)
         Assert.Contains("To: one@example.org, two@example.org", Mail)
@@ -60,7 +60,7 @@ Public Class SendMailTests
         Assert.Contains("X-RcptTo: one@example.org, two@example.org, cc@example.org, bcc@example.org", Mail)
         Assert.Contains("Subject: Weekly report", Mail)
         Assert.Contains("text/html", Mail)
-        Assert.Contains("line 1<br/>line 2", Mail)
+        Assert.Contains("line 1<br/>line 2<br/>line 3", Mail)
         Assert.Contains(Path.GetFileName(Attachment), Mail)
         Assert.Contains(Convert.ToBase64String(Text.Encoding.ASCII.GetBytes("attached text")), Mail)
     End Sub
