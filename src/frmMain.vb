@@ -29,9 +29,10 @@ Partial Public Class frmMain
         Else
             If BlankFields = True Then
                 ' The form is minimized and kept off the taskbar, so in the blank-field case only
-                ' the message box is visible. The form stays loaded.
+                ' the message box is visible. The form stays loaded. ShowInTaskbar re-creates the
+                ' window, which Mono cannot do inside Load, so it is set once Load has returned.
                 Me.WindowState = FormWindowState.Minimized
-                Me.ShowInTaskbar = False
+                Me.BeginInvoke(New MethodInvoker(Sub() Me.ShowInTaskbar = False))
                 ShowMsgBox()
             Else
                 ' The help text is filled in only in the interactive case. The designer texts are
