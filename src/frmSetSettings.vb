@@ -46,6 +46,8 @@ Public Class frmSetSettings
 
             'send the email
             SendMail(emailTo, emailCC, emailBCC, emailAttachment, emailFromAddress, My.Settings.EmailPassword, emailFromName, My.Settings.TSLSSL, My.Settings.MailServer, My.Settings.ServerPort, emailSubject, emailBody, emailHTML, False)
+            ' End always exits with code 0, so a failed send exits here with the code SendMail set.
+            If Environment.ExitCode <> 0 Then Environment.Exit(Environment.ExitCode)
             End
         End If
     End Sub
@@ -111,7 +113,8 @@ Public Class frmSetSettings
             ' around this call.
             smtpMail.Send(objMail)
         Catch ex As Exception
-            ' Errors are only shown in interactive mode; a failed command-line send ends silently.
+            ' Errors are shown in a message box in interactive mode; a failed command-line send
+            ' writes the reason to standard error and sets exit code 1.
             If Not frmMain.ShowSetSettings Then
                 If Not ex.InnerException Is Nothing Then
                     MsgBox(ex.InnerException.Message, , ex.Message)
@@ -121,6 +124,9 @@ Public Class frmSetSettings
                     Dim ErrMsg As String = ex.Message.Replace(" Learn more at                              ", Environment.NewLine & Environment.NewLine & "Check your username and password.")
                     MsgBox(ErrMsg, , "error")
                 End If
+            Else
+                Console.Error.WriteLine(ex.GetBaseException.Message)
+                Environment.ExitCode = 1
             End If
             ' A failed send returns here, so the test-success prompt below only appears after Send
             ' returned without error.

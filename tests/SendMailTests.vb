@@ -66,10 +66,13 @@ Public Class SendMailTests
     End Sub
 
     <Fact>
-    Public Sub FailedCommandLineSendReturnsWithoutSending()
+    Public Sub FailedCommandLineSendSendsNothingAndSetsExitCode1()
         Forms.frmMain.ShowSetSettings = True
         Forms.frmSetSettings.SendMail("one@example.org", "", "", "", "ann@example.org", "", "", True, "127.0.0.1", Port.ToString,
                                       "Weekly report", "body", False, False)
+        Dim ExitCode As Integer = Environment.ExitCode
+        Environment.ExitCode = 0
         Assert.Empty(Delivered())
+        Assert.Equal(1, ExitCode)
     End Sub
 End Class
