@@ -1,4 +1,5 @@
 Imports System.Net.Mail
+Imports System.Security.Cryptography
 ''' <summary>
 ''' Settings window for the mail tool. It loads and saves My.Settings and sends test mail. When
 ''' started from the command line, it sends with saved settings plus overrides, then ends.
@@ -45,7 +46,7 @@ Public Class frmSetSettings
             End If
 
             'send the email
-            SendMail(emailTo, emailCC, emailBCC, emailAttachment, emailFromAddress, My.Settings.EmailPassword, emailFromName, My.Settings.TSLSSL, My.Settings.MailServer, My.Settings.ServerPort, emailSubject, emailBody, emailHTML, False)
+            SendMail(emailTo, emailCC, emailBCC, emailAttachment, emailFromAddress, SavedPassword(), emailFromName, My.Settings.TSLSSL, My.Settings.MailServer, My.Settings.ServerPort, emailSubject, emailBody, emailHTML, False)
             ' End always exits with code 0, so a failed send exits here with the code SendMail set.
             If Environment.ExitCode <> 0 Then Environment.Exit(Environment.ExitCode)
             End
@@ -148,7 +149,7 @@ Public Class frmSetSettings
         My.Settings.Subject = txtEmailSubject.Text
         My.Settings.Body = txtEmailBody.Text
         My.Settings.ServerPort = txtServerPort.Text
-        My.Settings.EmailPassword = txtPassword.Text
+        My.Settings.EmailPassword = Convert.ToBase64String(ProtectedData.Protect(System.Text.Encoding.UTF8.GetBytes(txtPassword.Text), Nothing, DataProtectionScope.CurrentUser))
         My.Settings.Attachment = txtAttachment.Text
         My.Settings.CC = txtCC.Text
         My.Settings.BCC = txtBCC.Text
@@ -168,6 +169,20 @@ Public Class frmSetSettings
         My.Settings.Save()
     End Sub
 
+    ''' <summary>
+    ''' The saved password, which sSaveSettings encrypts for the current user. A password saved
+    ''' in plain text before that is returned as it is.
+    ''' </summary>
+    Private Function SavedPassword() As String
+        Try
+            Return System.Text.Encoding.UTF8.GetString(ProtectedData.Unprotect(Convert.FromBase64String(My.Settings.EmailPassword), Nothing, DataProtectionScope.CurrentUser))
+        Catch ex As FormatException
+            Return My.Settings.EmailPassword
+        Catch ex As CryptographicException
+            Return My.Settings.EmailPassword
+        End Try
+    End Function
+
     Private Sub sLoadSettings()
         txtFromName.Text = My.Settings.FromName
         txtFromEmailAddress.Text = My.Settings.FromAddress
@@ -179,7 +194,7 @@ Public Class frmSetSettings
         txtBCC.Text = My.Settings.BCC
         txtEmailBody.Text = My.Settings.Body
         txtServerPort.Text = My.Settings.ServerPort
-        txtPassword.Text = My.Settings.EmailPassword
+        txtPassword.Text = SavedPassword()
         ' Setting this checkbox raises its CheckedChanged handler, which also enables or clears
         ' the password box.
         cbxRequiresAuth.Checked = My.Settings.RequiresAuth
@@ -194,7 +209,7 @@ Public Class frmSetSettings
         If cbxRequiresAuth.Checked = True Then
             lblPassword.Enabled = True
             txtPassword.Enabled = True
-            txtPassword.Text = My.Settings.EmailPassword
+            txtPassword.Text = SavedPassword()
             cbxMaskPassword.Enabled = True
             cbxMaskPassword.Checked = My.Settings.MaskPassword
         ElseIf cbxRequiresAuth.Checked = False Then
@@ -271,7 +286,7 @@ Public Class frmSetSettings
         If String.Compare(My.Settings.Attachment, txtAttachment.Text) <> 0 Then intChanged += 1
         If String.Compare(My.Settings.Body, txtEmailBody.Text) <> 0 Then intChanged += 1
         If String.Compare(My.Settings.ServerPort, txtServerPort.Text) <> 0 Then intChanged += 1
-        If String.Compare(My.Settings.EmailPassword, txtPassword.Text) <> 0 Then intChanged += 1
+        If String.Compare(SavedPassword(), txtPassword.Text) <> 0 Then intChanged += 1
         If My.Settings.TSLSSL <> cbxEnableSSL.Checked Then intChanged += 1
         If My.Settings.MaskPassword <> cbxMaskPassword.Checked Then intChanged += 1
         If My.Settings.RequiresAuth <> cbxRequiresAuth.Checked Then intChanged += 1
@@ -321,7 +336,7 @@ Public Class frmSetSettings
             txtPassword.Enabled = True
             ' Turning auth back on restores the saved password, not whatever was typed before it
             ' was turned off.
-            txtPassword.Text = My.Settings.EmailPassword
+            txtPassword.Text = SavedPassword()
             cbxMaskPassword.Enabled = True
         ElseIf cbxRequiresAuth.Checked = False Then
             lblPassword.Enabled = False

@@ -41,6 +41,22 @@ Public Class SettingsWindowTests
     End Sub
 
     <Fact>
+    Public Sub SavedPasswordIsNotKeptAsTypedAndComesBack()
+        Dim f As frmSetSettings = OpenSettings()
+        f.radCustom.Checked = True
+        f.cbxRequiresAuth.Checked = True
+        f.txtPassword.Text = "s3cret pw"
+        f.btnSaveSettings.PerformClick()
+        f.Close()
+        Assert.DoesNotContain("s3cret", SwithMailv15.My.Settings.EmailPassword)
+        SwithMailv15.My.Settings.Reload()
+
+        f = OpenSettings()
+        Assert.Equal("s3cret pw", f.txtPassword.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub ResetBringsBackTheSavedValues()
         Dim f As frmSetSettings = OpenSettings()
         f.txtEmailSubject.Text = "saved subject"
