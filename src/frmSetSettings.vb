@@ -132,6 +132,13 @@ Public Class frmSetSettings
             ' A failed send returns here, so the test-success prompt below only appears after Send
             ' returned without error.
             Return
+        Finally
+            ' Releases the attachment file, which the message holds open. Mono's MailMessage.Dispose
+            ' leaves the attachments open, so they are disposed first.
+            If objMail IsNot Nothing Then
+                objMail.Attachments.Dispose()
+                objMail.Dispose()
+            End If
         End Try
         If TestSettings Then
             ' Only a test send offers to save; the command-line path passes False for
