@@ -242,7 +242,7 @@ Public Class frmSetSettings
     Private Sub sFieldsEnabled(ByVal TrueOrFalse As Boolean)
         txtFromName.Enabled = TrueOrFalse
         txtFromEmailAddress.Enabled = TrueOrFalse
-        txtPassword.Enabled = TrueOrFalse
+        txtPassword.Enabled = TrueOrFalse And cbxRequiresAuth.Checked
         txtAttachment.Enabled = TrueOrFalse
         txtCC.Enabled = TrueOrFalse
         txtBCC.Enabled = TrueOrFalse
