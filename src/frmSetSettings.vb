@@ -362,6 +362,9 @@ Public Class frmSetSettings
         txtEmailBody.Text = ""
         txtServerPort.Text = ""
         txtPassword.Text = ""
+        txtAttachment.Text = ""
+        txtCC.Text = ""
+        txtBCC.Text = ""
         cbxEnableSSL.Checked = False
         cbxMaskPassword.Checked = True
         cbxRequiresAuth.Checked = True
