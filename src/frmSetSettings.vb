@@ -432,7 +432,7 @@ Public Class frmSetSettings
         ' The stream is never read; it is closed right away and only the file path is kept in the
         ' attachment box.
         fs = OpenFileDialog1.OpenFile()
-        txtAttachment.Text = OpenFileDialog1.FileName.ToString
+        txtAttachment.Text = OpenFileDialog1.FileName
         If (fs IsNot Nothing) Then fs.Close()
     End Sub
 End Class
